@@ -9,16 +9,6 @@ Public Class ClientesDataSetTests
         Return row
     End Function
 
-    Private Shared Sub AssertSameClients(expected As ClientesDataSet, actual As ClientesDataSet)
-        Assert.NotNull(actual.Clientes)
-        Assert.Equal(expected.Clientes.Count, actual.Clientes.Count)
-        For Each row As ClientesDataSet.ClientesRow In expected.Clientes
-            Dim copy As ClientesDataSet.ClientesRow = actual.Clientes.FindById(row.Id)
-            Assert.Equal(row.Cuenta, copy.Cuenta)
-            Assert.Equal(row.Denominacion, copy.Denominacion)
-        Next
-    End Sub
-
     <Fact>
     Public Sub NewDataSetHasTheClientesTable()
         Dim ds As New ClientesDataSet()
@@ -147,7 +137,9 @@ Public Class ClientesDataSetTests
         Dim clone As ClientesDataSet = Assert.IsType(Of ClientesDataSet)(ds.Clone())
         Assert.NotNull(clone.Clientes)
         Assert.Equal(0, clone.Clientes.Count)
-        AssertSameClients(ds, Assert.IsType(Of ClientesDataSet)(ds.Copy()))
+        Dim copy As ClientesDataSet = Assert.IsType(Of ClientesDataSet)(ds.Copy())
+        Assert.Equal(2, copy.Clientes.Count)
+        Assert.Equal(ds.GetXml(), copy.GetXml())
 
         Dim tableClone As ClientesDataSet.ClientesDataTable = Assert.IsType(Of ClientesDataSet.ClientesDataTable)(ds.Clientes.Clone())
         Assert.NotNull(tableClone.IdColumn)
@@ -167,7 +159,8 @@ Public Class ClientesDataSetTests
             ds.WriteXml(path, XmlWriteMode.WriteSchema)
             Dim read As New ClientesDataSet()
             read.ReadXml(path)
-            AssertSameClients(ds, read)
+            Assert.Equal(2, read.Clientes.Count)
+            Assert.Equal(ds.GetXml(), read.GetXml())
         Finally
             File.Delete(path)
         End Try
@@ -184,7 +177,9 @@ Public Class ClientesDataSetTests
         Dim serializer As New XmlSerializer(GetType(ClientesDataSet))
         Dim text As New StringWriter()
         serializer.Serialize(text, ds)
-        AssertSameClients(ds, Assert.IsType(Of ClientesDataSet)(serializer.Deserialize(New StringReader(text.ToString()))))
+        Dim copy As ClientesDataSet = Assert.IsType(Of ClientesDataSet)(serializer.Deserialize(New StringReader(text.ToString())))
+        Assert.Equal(2, copy.Clientes.Count)
+        Assert.Equal(ds.GetXml(), copy.GetXml())
     End Sub
 
     <Fact>
@@ -209,7 +204,9 @@ Public Class ClientesDataSetTests
         Dim stream As New MemoryStream()
         formatter.Serialize(stream, ds)
         stream.Position = 0
-        AssertSameClients(ds, Assert.IsType(Of ClientesDataSet)(formatter.Deserialize(stream)))
+        Dim copy As ClientesDataSet = Assert.IsType(Of ClientesDataSet)(formatter.Deserialize(stream))
+        Assert.Equal(2, copy.Clientes.Count)
+        Assert.Equal(ds.GetXml(), copy.GetXml())
 #Enable Warning SYSLIB0011
     End Sub
 End Class
